@@ -1807,3 +1807,170 @@ Public Class PodatciDataSet
         End Property
     End Class
 End Class
+
+Namespace PodatciDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class KupciTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.MySqlConnector.MySqlDataAdapter
+        
+        Public Property ClearBeforeFill As Boolean = true
+        
+        Public Sub New()
+            MyBase.New
+            Dim connection As Global.MySqlConnector.MySqlConnection = New Global.MySqlConnector.MySqlConnection(Global.WindowsApplication1.My.MySettings.Default.PodatciConnectionString)
+            Me._adapter = New Global.MySqlConnector.MySqlDataAdapter("SELECT KupacID, Ime, Prezime, Adresa, Telefon, Grad, Email FROM Kupci", connection)
+            Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Kupci (Ime, Prezime, Adresa, Telefon, Grad, Email) VALUES (@Ime, @Prezime, @Adresa, @Telefon, @Grad, @Email);"& _ 
+                " SELECT KupacID, Ime, Prezime, Adresa, Telefon, Grad, Email FROM Kupci WHERE KupacID = LAST_INSERT_ID()", connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Kupci SET Ime = @Ime, Prezime = @Prezime, Adresa = @Adresa, Telefon = @Telefon, Grad = @Grad, Email = @Email"& _ 
+                " WHERE KupacID = @Original_KupacID", connection)
+            For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Ime", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Ime"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Prezime", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Prezime"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Adresa", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Adresa"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Telefon", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Telefon"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Grad", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Grad"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Email", Global.MySqlConnector.MySqlDbType.VarChar, 50, "Email"))
+            Next
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Original_KupacID", Global.MySqlConnector.MySqlDbType.Int32, 0, Global.System.Data.ParameterDirection.Input, false, 0, 0, "KupacID", Global.System.Data.DataRowVersion.Original, Nothing))
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As PodatciDataSet.KupciDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataSet As PodatciDataSet) As Integer
+            Return Me._adapter.Update(dataSet, "Kupci")
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class PredracunTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.MySqlConnector.MySqlDataAdapter
+        
+        Public Property ClearBeforeFill As Boolean = true
+        
+        Public Sub New()
+            MyBase.New
+            Dim connection As Global.MySqlConnector.MySqlConnection = New Global.MySqlConnector.MySqlConnection(Global.WindowsApplication1.My.MySettings.Default.PodatciConnectionString)
+            Me._adapter = New Global.MySqlConnector.MySqlDataAdapter("SELECT RacunID, KupacID, Datum, DatumIsporuke, Iznos, Popust FROM Predracun", connection)
+            Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Predracun (KupacID, Datum, DatumIsporuke, Iznos, Popust) VALUES (@KupacID, @Datum, @DatumIsporuke, @Iznos, @Popust);"& _ 
+                " SELECT RacunID, KupacID, Datum, DatumIsporuke, Iznos, Popust FROM Predracun WHERE RacunID = LAST_INSERT_ID()", connection)
+            Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Predracun SET KupacID = @KupacID, Datum = @Datum, DatumIsporuke = @DatumIsporuke, Iznos = @Iznos, Popust = @Popust"& _ 
+                " WHERE RacunID = @Original_RacunID", connection)
+            For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@KupacID", Global.MySqlConnector.MySqlDbType.Int32, 0, "KupacID"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Datum", Global.MySqlConnector.MySqlDbType.DateTime, 0, "Datum"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@DatumIsporuke", Global.MySqlConnector.MySqlDbType.DateTime, 0, "DatumIsporuke"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Iznos", Global.MySqlConnector.MySqlDbType.NewDecimal, 0, "Iznos"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Popust", Global.MySqlConnector.MySqlDbType.Float, 0, "Popust"))
+            Next
+            Me._adapter.DeleteCommand = New Global.MySqlConnector.MySqlCommand("DELETE FROM Predracun WHERE RacunID = @Original_RacunID", connection)
+            For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.UpdateCommand, Me._adapter.DeleteCommand}
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@Original_RacunID", Global.MySqlConnector.MySqlDbType.Int32, 0, Global.System.Data.ParameterDirection.Input, false, 0, 0, "RacunID", Global.System.Data.DataRowVersion.Original, Nothing))
+            Next
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As PodatciDataSet.PredracunDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataSet As PodatciDataSet) As Integer
+            Return Me._adapter.Update(dataSet, "Predracun")
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class VrataTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.MySqlConnector.MySqlDataAdapter
+        
+        Public Property ClearBeforeFill As Boolean = true
+        
+        Public Sub New()
+            MyBase.New
+            Dim connection As Global.MySqlConnector.MySqlConnection = New Global.MySqlConnector.MySqlConnection(Global.WindowsApplication1.My.MySettings.Default.PodatciConnectionString)
+            Me._adapter = New Global.MySqlConnector.MySqlDataAdapter("SELECT RacunID, NazivVrata, VisinaVrata, SirinaVrata, BrojHorizontala FROM Vrata", connection)
+            Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Vrata (RacunID, NazivVrata, VisinaVrata, SirinaVrata, BrojHorizontala) VALUES (@RacunID, @NazivVrata, @VisinaVrata, @SirinaVrata, @BrojHorizontala)", connection)
+            'Vrata has no key: the update finds the row by all its original values, NULL included, and changes that one row.
+            Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Vrata SET RacunID = @RacunID, NazivVrata = @NazivVrata, VisinaVrata = @VisinaVrata, SirinaVrata = @SirinaVrata, BrojHorizontala = @BrojHorizontala"& _ 
+                " WHERE RacunID <=> @Original_RacunID AND NazivVrata <=> @Original_NazivVrata AND VisinaVrata <=> @Original_VisinaVrata"& _ 
+                " AND SirinaVrata <=> @Original_SirinaVrata AND BrojHorizontala <=> @Original_BrojHorizontala LIMIT 1", connection)
+            For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@RacunID", Global.MySqlConnector.MySqlDbType.Int32, 0, "RacunID"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@NazivVrata", Global.MySqlConnector.MySqlDbType.VarChar, 50, "NazivVrata"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@VisinaVrata", Global.MySqlConnector.MySqlDbType.Int32, 0, "VisinaVrata"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@SirinaVrata", Global.MySqlConnector.MySqlDbType.Int32, 0, "SirinaVrata"))
+                command.Parameters.Add(New Global.MySqlConnector.MySqlParameter("@BrojHorizontala", Global.MySqlConnector.MySqlDbType.Int32, 0, "BrojHorizontala"))
+            Next
+            For Each parameter As Global.MySqlConnector.MySqlParameter In Me._adapter.InsertCommand.Parameters
+                Me._adapter.UpdateCommand.Parameters.Add(New Global.MySqlConnector.MySqlParameter(parameter.ParameterName.Replace("@", "@Original_"), parameter.MySqlDbType, parameter.Size, Global.System.Data.ParameterDirection.Input, true, 0, 0, parameter.SourceColumn, Global.System.Data.DataRowVersion.Original, Nothing))
+            Next
+        End Sub
+        
+        Public Overridable Function Fill(ByVal dataTable As PodatciDataSet.VrataDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me._adapter.Fill(dataTable)
+        End Function
+        
+        Public Overridable Overloads Function Update(ByVal dataSet As PodatciDataSet) As Integer
+            Return Me._adapter.Update(dataSet, "Vrata")
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Holds the table adapters of the DataSet and the order in which they save it.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder As UpdateOrderOption
+        
+        Public Property KupciTableAdapter As KupciTableAdapter
+        
+        Public Property PredracunTableAdapter As PredracunTableAdapter
+        
+        Public Property VrataTableAdapter As VrataTableAdapter
+        
+        Public Property BackupDataSetBeforeUpdate As Boolean
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            
+            InsertUpdateDelete = 0
+            
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace
