@@ -93,9 +93,11 @@ Public Class FormTests
         Enter(form.PopustTextBox, "2.5")
         Assert.IsTrue(Save())
 
-        Assert.AreEqual("3|Marko|Babic|Korzo 3|05133|Rijeka|marko@example.com", Database.Rows("SELECT * FROM Kupci").Last())
-        Assert.AreEqual("4|3|04/01/2026 00:00:00|04/15/2026 00:00:00|450.25|2.5", Database.Rows("SELECT * FROM Predracun").Last())
-        Assert.AreEqual({3, 4}, {Database.Rows("SELECT * FROM Kupci").Length, Database.Rows("SELECT * FROM Predracun").Length})
+        Dim kupci As String() = Database.Rows("SELECT * FROM Kupci")
+        Dim predracun As String() = Database.Rows("SELECT * FROM Predracun")
+        Assert.AreEqual("3|Marko|Babic|Korzo 3|05133|Rijeka|marko@example.com", kupci.Last())
+        Assert.AreEqual("4|3|04/01/2026 00:00:00|04/15/2026 00:00:00|450.25|2.5", predracun.Last())
+        Assert.AreEqual({3, 4}, {kupci.Length, predracun.Length})
         Assert.AreEqual({"3", "4"}, {form.KupacIDTextBox1.Text, form.RacunIDTextBox.Text})
     End Sub
 
