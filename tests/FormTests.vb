@@ -66,8 +66,10 @@ Public Class FormTests
     <Test>
     Public Sub NavigatorBrowsesTheInvoices()
         Dim shown As Func(Of String()) = Function() {form.BindingNavigatorPositionItem.Text, form.BindingNavigatorCountItem.Text, form.RacunIDTextBox.Text, form.IznosTextBox.Text}
+        Enter(form.PopustTextBox, "7")
         form.BindingNavigatorMoveNextItem.PerformClick()
         Assert.AreEqual({"2", "of 3", "2", "200.50"}, shown())
+        Assert.AreEqual(7, form.PodatciDataSet.Predracun(0).Popust)
         form.BindingNavigatorMoveLastItem.PerformClick()
         Assert.AreEqual({"3", "of 3", "3", "300.00"}, shown())
         Assert.AreEqual(New Date(2026, 3, 5), form.DatumDateTimePicker.Value)

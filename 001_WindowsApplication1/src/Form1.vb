@@ -2,16 +2,8 @@ Public Class Form1
 
     Private Sub PredracunBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PredracunBindingNavigatorSaveItem.Click
         ' Commits edits still pending in controls and current rows; without this, Update skips the
-        ' latest edit. Mono's Validate does nothing, so the focused control's bindings write its value
-        ' here; a value that the row refuses stays out of it, as with Validate.
-        If Me.ActiveControl IsNot Nothing Then
-            For Each binding As System.Windows.Forms.Binding In Me.ActiveControl.DataBindings
-                Try
-                    binding.WriteValue()
-                Catch ex As System.Exception
-                End Try
-            Next
-        End If
+        ' latest edit.
+        Me.WriteActiveControl()
         Me.KupciBindingSource.EndEdit()
         Me.PredracunBindingSource.EndEdit()
         Me.VrataBindingSource.EndEdit()
@@ -24,6 +16,21 @@ Public Class Form1
         Me.KupciBindingSource.ResetBindings(False)
         Me.PredracunBindingSource.ResetBindings(False)
         MsgBox("uredu")
+
+    End Sub
+
+    Private Sub WriteActiveControl() Handles BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorAddNewItem.Click, BindingNavigatorDeleteItem.Click
+        ' Writes the focused control's value to its row, as .NET's Validate does before Save and
+        ' before each navigator button acts; Mono's does neither. A value that the row refuses
+        ' stays out of it, as with Validate.
+        If Me.ActiveControl IsNot Nothing Then
+            For Each binding As System.Windows.Forms.Binding In Me.ActiveControl.DataBindings
+                Try
+                    binding.WriteValue()
+                Catch ex As System.Exception
+                End Try
+            Next
+        End If
 
     End Sub
 
