@@ -144,11 +144,16 @@ Public Class FormTests
         form.BindingNavigatorAddNewItem.PerformClick()
         Enter(form.KupacIDTextBox, "2")
         Enter(form.IznosTextBox, "99")
+        ' The cursor stays in Iznos, which Mono doesn't let go of while it is empty: it is filled first.
+        form.BindingNavigatorAddNewItem.PerformClick()
+        Enter(form.IznosTextBox, "98")
+        Enter(form.KupacIDTextBox, "1")
         Assert.IsTrue(Save())
-        Assert.AreEqual("4|2|||99.00|", Database.Rows("SELECT * FROM Predracun").Last())
+        Assert.AreEqual({"4|2|||99.00|", "5|1|||98.00|"}, Database.Rows("SELECT * FROM Predracun").Skip(3))
+        Assert.AreEqual({4, 5}, form.PodatciDataSet.Predracun.Skip(3).Select(Function(row) row.RacunID))
 
         form.BindingNavigatorDeleteItem.PerformClick()
         Assert.IsTrue(Save())
-        Assert.AreEqual({"1", "2", "3"}, Database.Rows("SELECT RacunID FROM Predracun"))
+        Assert.AreEqual({"1", "2", "3", "4"}, Database.Rows("SELECT RacunID FROM Predracun"))
     End Sub
 End Class

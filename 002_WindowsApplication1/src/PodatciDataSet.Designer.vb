@@ -1829,6 +1829,7 @@ Namespace PodatciDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Kupci (Ime, Prezime, Adresa, Telefon, Grad, Email) VALUES (@Ime, @Prezime, @Adresa, @Telefon, @Grad, @Email);"& _ 
                 " SELECT KupacID, Ime, Prezime, Adresa, Telefon, Grad, Email FROM Kupci WHERE KupacID = LAST_INSERT_ID()", connection)
             Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateBatchSize = 1
             Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Kupci SET Ime = @Ime, Prezime = @Prezime, Adresa = @Adresa, Telefon = @Telefon, Grad = @Grad, Email = @Email"& _ 
                 " WHERE KupacID = @Original_KupacID", connection)
             For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
@@ -1873,6 +1874,7 @@ Namespace PodatciDataSetTableAdapters
             Me._adapter.InsertCommand = New Global.MySqlConnector.MySqlCommand("INSERT INTO Predracun (KupacID, Datum, DatumIsporuke, Iznos, Popust) VALUES (@KupacID, @Datum, @DatumIsporuke, @Iznos, @Popust);"& _ 
                 " SELECT RacunID, KupacID, Datum, DatumIsporuke, Iznos, Popust FROM Predracun WHERE RacunID = LAST_INSERT_ID()", connection)
             Me._adapter.InsertCommand.UpdatedRowSource = Global.System.Data.UpdateRowSource.FirstReturnedRecord
+            Me._adapter.UpdateBatchSize = 1
             Me._adapter.UpdateCommand = New Global.MySqlConnector.MySqlCommand("UPDATE Predracun SET KupacID = @KupacID, Datum = @Datum, DatumIsporuke = @DatumIsporuke, Iznos = @Iznos, Popust = @Popust"& _ 
                 " WHERE RacunID = @Original_RacunID", connection)
             For Each command As Global.MySqlConnector.MySqlCommand In New Global.MySqlConnector.MySqlCommand() {Me._adapter.InsertCommand, Me._adapter.UpdateCommand}
