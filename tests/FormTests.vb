@@ -149,7 +149,9 @@ Public Class FormTests
         Enter(form.IznosTextBox, "98")
         Enter(form.KupacIDTextBox, "1")
         Assert.IsTrue(Save())
-        Assert.AreEqual({"4|2|||99.00|", "5|1|||98.00|"}, Database.Rows("SELECT * FROM Predracun").Skip(3))
+        ' The dates that the pickers show, today, are saved with each new invoice.
+        Dim today As String = Convert.ToString(Date.Today, Globalization.CultureInfo.InvariantCulture)
+        Assert.AreEqual({"4|2|" & today & "|" & today & "|99.00|", "5|1|" & today & "|" & today & "|98.00|"}, Database.Rows("SELECT * FROM Predracun").Skip(3))
         Assert.AreEqual({4, 5}, form.PodatciDataSet.Predracun.Skip(3).Select(Function(row) row.RacunID))
 
         form.BindingNavigatorDeleteItem.PerformClick()

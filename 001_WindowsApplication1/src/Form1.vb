@@ -37,6 +37,9 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler Me.DatumDateTimePicker.DataBindings("Value").Format, AddressOf Me.Datum_Format
         AddHandler Me.DatumIsporukeDateTimePicker.DataBindings("Value").Format, AddressOf Me.Datum_Format
+        ' A new invoice holds the date that its pickers show, today, so that Save doesn't leave it without one.
+        Me.PodatciDataSet.Predracun.DatumColumn.DefaultValue = Date.Today
+        Me.PodatciDataSet.Predracun.DatumIsporukeColumn.DefaultValue = Date.Today
         Me.VrataTableAdapter.Fill(Me.PodatciDataSet.Vrata)
         Me.KupciTableAdapter.Fill(Me.PodatciDataSet.Kupci)
         Me.PredracunTableAdapter.Fill(Me.PodatciDataSet.Predracun)
