@@ -10,7 +10,7 @@ if ! dpkg -s "${packages[@]}" >/dev/null 2>&1; then
     DEBIAN_FRONTEND=noninteractive apt-get install -y --no-install-recommends "${packages[@]}"
 fi
 service mariadb start
-mysql < 002_WindowsApplication1/src/Podatci.sql
+mysql < WindowsApplication1/Podatci.sql
 
 case "${1:-}" in
 test)
@@ -19,8 +19,8 @@ test)
     xvfb-run -a mono "$nuget_packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe" \
         tests/bin/Debug/net48/Tests.dll --noresult ;;
 start)
-    dotnet build 001_WindowsApplication1/src/WindowsApplication1.vbproj
-    program=001_WindowsApplication1/src/bin/Debug/net48/WindowsApplication1.exe
+    dotnet build WindowsApplication1/WindowsApplication1.vbproj
+    program=WindowsApplication1/bin/Debug/net48/WindowsApplication1.exe
     if [ -n "${DISPLAY:-}" ]; then mono "$program"; else xvfb-run -a mono "$program"; fi ;;
 *)
     echo "usage: $0 test|start" >&2
